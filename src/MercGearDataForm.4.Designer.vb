@@ -1,0 +1,4 @@
+Partial Class MercGearDataForm
+    Inherits GUI.BaseDataForm
+
+End Class

@@ -1,0 +1,28 @@
+Partial Public Class MercGearDataForm
+    Inherits GUI.BaseDataForm
+
+    ''' <summary>
+    ''' InitializeComponent runs before Bind, so the controls exist when the record is bound.
+    ''' </summary>
+    Public Sub New(ByVal recordID As Integer, ByVal formText As String)
+        MyBase.New(recordID, formText)
+        InitializeComponent()
+
+        ' The filter is built by concatenation, so an id of 12 gives "mIndex=12".
+        Bind("MERCGEAR", "mIndex=" & id)
+
+    End Sub
+
+    Public Shared Sub Open(ByVal id As Integer, ByVal name As String)
+        Dim formText As String = "Starting Gear - " & name
+
+        ' The window title is the only key for the open check, so if a window with that title is
+        ' already open, nothing happens. Two characters sharing a name get the same title, and the
+        ' second one will not open.
+        If Not Main.MainWindow.FormOpen(formText) Then
+            Dim DataForm As New MercGearDataForm(id, formText)
+
+            Main.MainWindow.ShowForm(DataForm)
+        End If
+    End Sub
+End Class
