@@ -1,4 +1,0 @@
-Partial Class MercGearDataForm
-    Inherits GUI.BaseDataForm
-
-End Class
