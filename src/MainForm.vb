@@ -59,9 +59,15 @@ Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Writes the gear records back to the file they came from.
+    ''' Writes the gear records back to the file they came from, a value still being typed in the active
+    ''' data window included.
     ''' </summary>
     Private Sub SaveMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveMenuItem.Click
+        If Me.ActiveMdiChild IsNot Nothing AndAlso Me.ActiveMdiChild.ActiveControl IsNot Nothing Then
+            For Each columnBinding As System.Windows.Forms.Binding In Me.ActiveMdiChild.ActiveControl.DataBindings
+                columnBinding.WriteValue()
+            Next
+        End If
         Main.GearData.WriteXml(System.IO.Path.Combine(Main.DataFolder, "MercStartingGear.xml"))
     End Sub
 End Class

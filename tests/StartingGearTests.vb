@@ -69,6 +69,9 @@ Public Class StartingGearTests
         gear.VestStatusUpDown.Value = 55D
         gear.VestDropCheckBox.Checked = True
         gear.NumericUpDown17.Value = 9D
+        ' A status typed into the focused field, with no other field chosen since, is saved too.
+        gear.ActiveControl = gear.WeaponStatusUpDown
+        gear.WeaponStatusUpDown.Controls.OfType(Of System.Windows.Forms.TextBox)().Single().Text = "45"
 
         ' The record holds the edits as its current values: no edit is left pending.
         Dim record As System.Data.DataRow = GUI.Main.GearData.Tables("MERCGEAR").Select("mIndex=1")(0)
@@ -84,6 +87,7 @@ Public Class StartingGearTests
         Xunit.Assert.Equal("55", merc("mVestStatus").InnerText)
         Xunit.Assert.Equal("1", merc("mVestDrop").InnerText)
         Xunit.Assert.Equal("9", merc("mSmall0Quantity").InnerText)
+        Xunit.Assert.Equal("45", merc("mWeaponStatus").InnerText)
         Xunit.Assert.Equal(3, saved.SelectNodes("/MERCGEARLIST/MERCGEAR").Count)
     End Sub
 End Class
