@@ -14,11 +14,11 @@ Partial Public Class MercGearDataForm
     End Sub
 
     Public Shared Sub Open(ByVal id As Integer, ByVal name As String)
-        Dim formText As String = "Starting Gear - " & name
+        Dim formText As String = "Starting Gear - " & name & " (" & id & ")"
 
         ' The window title is the only key for the open check, so if a window with that title is
-        ' already open, nothing happens. Two characters sharing a name get the same title, and the
-        ' second one will not open.
+        ' already open, nothing happens. The title holds the index as well as the name, so two
+        ' characters sharing a name each get their own window.
         If Not Main.MainWindow.FormOpen(formText) Then
             Dim DataForm As New MercGearDataForm(id, formText)
 

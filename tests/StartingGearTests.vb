@@ -41,9 +41,15 @@ Public Class StartingGearTests
         GUI.MercGearDataForm.Open(1, "Boris Kettle")
 
         Dim child As System.Windows.Forms.Form = Xunit.Assert.Single(GUI.Main.MainWindow.MdiChildren)
-        Xunit.Assert.Equal("Starting Gear - Boris Kettle", child.Text)
-        Xunit.Assert.True(GUI.Main.MainWindow.FormOpen("Starting Gear - Boris Kettle"))
+        Xunit.Assert.Equal("Starting Gear - Boris Kettle (1)", child.Text)
+        Xunit.Assert.True(GUI.Main.MainWindow.FormOpen("Starting Gear - Boris Kettle (1)"))
         Xunit.Assert.False(GUI.Main.MainWindow.FormOpen("Starting Gear - Boris"))
+
+        ' Another merc of the same name gets a window of its own.
+        GUI.Main.GearData.Tables("MERCGEAR").Rows(2)("mName") = "Boris Kettle"
+        GUI.MercGearDataForm.Open(2, "Boris Kettle")
+        Xunit.Assert.Equal(2, GUI.Main.MainWindow.MdiChildren.Length)
+        Xunit.Assert.Equal("2", CType(GUI.Main.MainWindow.MdiChildren.Last(), GUI.MercGearDataForm).IndexLabel.Text)
     End Sub
 
     <Xunit.Fact>
