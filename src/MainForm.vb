@@ -54,8 +54,9 @@ Public Class MainForm
     End Sub
 
     Private Sub MercList_ItemActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles MercList.ItemActivate
-        Dim merc As System.Windows.Forms.ListViewItem = Me.MercList.SelectedItems(0)
-        MercGearDataForm.Open(merc.Text, merc.SubItems(1).Text)
+        For Each merc As System.Windows.Forms.ListViewItem In Me.MercList.SelectedItems
+            MercGearDataForm.Open(merc.Text, merc.SubItems(1).Text)
+        Next
     End Sub
 
     ''' <summary>

@@ -34,10 +34,14 @@ Public Class StartingGearTests
 
     <Xunit.Fact>
     Public Sub ChoosingAMercOpensOneWindowForItsTitle()
+        ' ItemActivate is what a double-click or Enter raises, also a double-click below the last merc.
+        Dim activate As System.Reflection.MethodInfo = GetType(System.Windows.Forms.ListView).GetMethod("OnItemActivate", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic)
+        activate.Invoke(GUI.Main.MainWindow.MercList, New Object() {System.EventArgs.Empty})
+        Xunit.Assert.Empty(GUI.Main.MainWindow.MdiChildren)
+
         GUI.Main.MainWindow.MercList.Items(1).Selected = True
         GUI.Main.MainWindow.MercList.Items(1).Focused = True
-        ' ItemActivate is what a double-click or Enter raises.
-        GetType(System.Windows.Forms.ListView).GetMethod("OnItemActivate", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).Invoke(GUI.Main.MainWindow.MercList, New Object() {System.EventArgs.Empty})
+        activate.Invoke(GUI.Main.MainWindow.MercList, New Object() {System.EventArgs.Empty})
         GUI.MercGearDataForm.Open(1, "Boris Kettle")
 
         Dim child As System.Windows.Forms.Form = Xunit.Assert.Single(GUI.Main.MainWindow.MdiChildren)
