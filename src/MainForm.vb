@@ -65,8 +65,10 @@ Public Class MainForm
     ''' </summary>
     Private Sub SaveMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveMenuItem.Click
         If Me.ActiveMdiChild IsNot Nothing AndAlso Me.ActiveMdiChild.ActiveControl IsNot Nothing Then
+            ' Reading the bound property has the control take the text still being typed, which its
+            ' binding then writes; a value that the control cannot show stays as it is.
             For Each columnBinding As System.Windows.Forms.Binding In Me.ActiveMdiChild.ActiveControl.DataBindings
-                columnBinding.WriteValue()
+                Microsoft.VisualBasic.Interaction.CallByName(columnBinding.Control, columnBinding.PropertyName, Microsoft.VisualBasic.CallType.Get)
             Next
         End If
         Main.GearData.WriteXml(System.IO.Path.Combine(Main.DataFolder, "MercStartingGear.xml"))
