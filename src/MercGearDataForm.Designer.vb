@@ -115,13 +115,13 @@ Partial Class MercGearDataForm
     Friend WithEvents BigPocket2QtyUpDown As System.Windows.Forms.NumericUpDown
     Friend WithEvents BigPocket3DropCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents BigPocket1QtyUpDown As System.Windows.Forms.NumericUpDown
-    Friend WithEvents NumericUpDown4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BigPocket3StatusUpDown As System.Windows.Forms.NumericUpDown
     Friend WithEvents BigPocket2DropCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents BigPocket3ComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents BigPocket0QtyUpDown As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label9 As System.Windows.Forms.Label
-    Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BigPocket2StatusUpDown As System.Windows.Forms.NumericUpDown
     Friend WithEvents BigPocket1DropCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents BigPocket2ComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents Label6 As System.Windows.Forms.Label

@@ -104,13 +104,13 @@ Partial Class MercGearDataForm
         Me.BigPocket2QtyUpDown = New System.Windows.Forms.NumericUpDown
         Me.BigPocket3DropCheckBox = New System.Windows.Forms.CheckBox
         Me.BigPocket1QtyUpDown = New System.Windows.Forms.NumericUpDown
-        Me.NumericUpDown4 = New System.Windows.Forms.NumericUpDown
+        Me.BigPocket3StatusUpDown = New System.Windows.Forms.NumericUpDown
         Me.BigPocket2DropCheckBox = New System.Windows.Forms.CheckBox
         Me.BigPocket3ComboBox = New System.Windows.Forms.ComboBox
         Me.Label8 = New System.Windows.Forms.Label
         Me.BigPocket0QtyUpDown = New System.Windows.Forms.NumericUpDown
         Me.Label9 = New System.Windows.Forms.Label
-        Me.NumericUpDown2 = New System.Windows.Forms.NumericUpDown
+        Me.BigPocket2StatusUpDown = New System.Windows.Forms.NumericUpDown
         Me.BigPocket1DropCheckBox = New System.Windows.Forms.CheckBox
         Me.BigPocket2ComboBox = New System.Windows.Forms.ComboBox
         Me.Label6 = New System.Windows.Forms.Label
@@ -208,9 +208,9 @@ Partial Class MercGearDataForm
         CType(Me.BigPocket3QtyUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BigPocket2QtyUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BigPocket1QtyUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.NumericUpDown4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BigPocket3StatusUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BigPocket0QtyUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.NumericUpDown2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BigPocket2StatusUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BigPocket1StatusUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BigPocket0StatusUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox5.SuspendLayout()
@@ -1244,13 +1244,13 @@ Partial Class MercGearDataForm
         Me.GroupBox15.Controls.Add(Me.BigPocket2QtyUpDown)
         Me.GroupBox15.Controls.Add(Me.BigPocket3DropCheckBox)
         Me.GroupBox15.Controls.Add(Me.BigPocket1QtyUpDown)
-        Me.GroupBox15.Controls.Add(Me.NumericUpDown4)
+        Me.GroupBox15.Controls.Add(Me.BigPocket3StatusUpDown)
         Me.GroupBox15.Controls.Add(Me.BigPocket2DropCheckBox)
         Me.GroupBox15.Controls.Add(Me.BigPocket3ComboBox)
         Me.GroupBox15.Controls.Add(Me.Label8)
         Me.GroupBox15.Controls.Add(Me.BigPocket0QtyUpDown)
         Me.GroupBox15.Controls.Add(Me.Label9)
-        Me.GroupBox15.Controls.Add(Me.NumericUpDown2)
+        Me.GroupBox15.Controls.Add(Me.BigPocket2StatusUpDown)
         Me.GroupBox15.Controls.Add(Me.BigPocket1DropCheckBox)
         Me.GroupBox15.Controls.Add(Me.BigPocket2ComboBox)
         Me.GroupBox15.Controls.Add(Me.Label6)
@@ -1317,14 +1317,14 @@ Partial Class MercGearDataForm
         Me.BigPocket1QtyUpDown.TabIndex = 7
         Me.BigPocket1QtyUpDown.Tag = "mBig1Quantity"
         '
-        'NumericUpDown4
+        'BigPocket3StatusUpDown
         '
-        Me.NumericUpDown4.Location = New System.Drawing.Point(338, 118)
-        Me.NumericUpDown4.Margin = New System.Windows.Forms.Padding(4)
-        Me.NumericUpDown4.Name = "NumericUpDown4"
-        Me.NumericUpDown4.Size = New System.Drawing.Size(72, 22)
-        Me.NumericUpDown4.TabIndex = 13
-        Me.NumericUpDown4.Tag = "mBig3Status"
+        Me.BigPocket3StatusUpDown.Location = New System.Drawing.Point(338, 118)
+        Me.BigPocket3StatusUpDown.Margin = New System.Windows.Forms.Padding(4)
+        Me.BigPocket3StatusUpDown.Name = "BigPocket3StatusUpDown"
+        Me.BigPocket3StatusUpDown.Size = New System.Drawing.Size(72, 22)
+        Me.BigPocket3StatusUpDown.TabIndex = 13
+        Me.BigPocket3StatusUpDown.Tag = "mBig3Status"
         '
         'BigPocket2DropCheckBox
         '
@@ -1382,14 +1382,14 @@ Partial Class MercGearDataForm
         Me.Label9.Text = "Qty:"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'NumericUpDown2
+        'BigPocket2StatusUpDown
         '
-        Me.NumericUpDown2.Location = New System.Drawing.Point(338, 86)
-        Me.NumericUpDown2.Margin = New System.Windows.Forms.Padding(4)
-        Me.NumericUpDown2.Name = "NumericUpDown2"
-        Me.NumericUpDown2.Size = New System.Drawing.Size(72, 22)
-        Me.NumericUpDown2.TabIndex = 9
-        Me.NumericUpDown2.Tag = "mBig2Status"
+        Me.BigPocket2StatusUpDown.Location = New System.Drawing.Point(338, 86)
+        Me.BigPocket2StatusUpDown.Margin = New System.Windows.Forms.Padding(4)
+        Me.BigPocket2StatusUpDown.Name = "BigPocket2StatusUpDown"
+        Me.BigPocket2StatusUpDown.Size = New System.Drawing.Size(72, 22)
+        Me.BigPocket2StatusUpDown.TabIndex = 9
+        Me.BigPocket2StatusUpDown.Tag = "mBig2Status"
         '
         'BigPocket1DropCheckBox
         '
@@ -2193,9 +2193,9 @@ Partial Class MercGearDataForm
         CType(Me.BigPocket3QtyUpDown, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BigPocket2QtyUpDown, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BigPocket1QtyUpDown, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.NumericUpDown4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BigPocket3StatusUpDown, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BigPocket0QtyUpDown, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.NumericUpDown2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BigPocket2StatusUpDown, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BigPocket1StatusUpDown, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BigPocket0StatusUpDown, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox5.ResumeLayout(False)
