@@ -20,8 +20,7 @@ Public Class BaseDataForm
     ''' column of the row that the filter selects. An item ComboBox picks from the items table.
     ''' </summary>
     Protected Sub Bind(ByVal tableName As String, ByVal filter As String)
-        Dim table As System.Data.DataTable = Main.GearData.Tables(tableName)
-        BindControls(Controls, New System.Data.DataView(table, filter, "", System.Data.DataViewRowState.CurrentRows))
+        BindControls(Controls, New System.Data.DataView(Main.GearData.Tables(tableName), filter, "", System.Data.DataViewRowState.CurrentRows))
     End Sub
 
     Private Sub BindControls(ByVal children As System.Windows.Forms.Control.ControlCollection, ByVal record As System.Data.DataView)

@@ -20,9 +20,7 @@ Partial Public Class MercGearDataForm
         ' already open, nothing happens. The title holds the index as well as the name, so two
         ' characters sharing a name each get their own window.
         If Not Main.MainWindow.FormOpen(formText) Then
-            Dim DataForm As New MercGearDataForm(id, formText)
-
-            Main.MainWindow.ShowForm(DataForm)
+            Main.MainWindow.ShowForm(New MercGearDataForm(id, formText))
         End If
     End Sub
 End Class
